@@ -2,8 +2,7 @@ Friend Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim angka1, angka2, hasil As Double
         angka1 = Double.Parse(txtangka1.Text)
-        ' Parsed for every operation, so square root and power also fail on an empty second box.
-        angka2 = Double.Parse(txtangka2.Text)
+        If radpembagian.Checked Or radpenjumlahan.Checked Or radpengurangan.Checked Or radperkalian.Checked Then angka2 = Double.Parse(txtangka2.Text)
         ' Shown as 0 if no operation is picked.
         hasil = 0
 

@@ -28,6 +28,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub AkarAndPangkatNeedNoBilangan2()
+        Assert.Equal(" 4", Hitung("16", "", "", "radakar"))
+        Assert.Equal(" 1024", Hitung("2", "", "10", "radpangkat"))
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheWindow()
         Dim form As New Form1()
         form.Show()
