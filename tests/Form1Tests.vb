@@ -1,5 +1,4 @@
 Imports System.Windows.Forms
-Imports TugasPrilaRel
 Imports Xunit
 
 ' Drives Form1 as a user does. All tests sit in one class, so xunit runs them one at a time.
