@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Drives Form1 as a user does. All tests sit in one class, so xunit runs them one at a time.
 Public Class Form1Tests
     Private Shared Function Hitung(bilangan1 As String, bilangan2 As String, pangkat As String, operasi As String) As String
